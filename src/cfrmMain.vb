@@ -15,6 +15,10 @@ Public Class cfrmMain
     ''' This is the value of the card on offer, read by SetStatus and picSlot_Click.
     ''' </summary>
     Private shrValue As Short
+    ''' <summary>
+    ''' The Total Scores of the games played since the program started, for Top Scores.
+    ''' </summary>
+    Private objTopScores As New List(Of Double)
 
     ''' <summary>
     ''' A slot stays clickable only while the current card keeps its total at or below 21 and fewer
@@ -55,6 +59,47 @@ Public Class cfrmMain
         Call ClearLabel()
         Call NieuweKaart()
 
+    End Sub
+
+    ''' <summary>
+    ''' Deals the next card onto picCard and lets SetStatus decide which hands may take it.
+    ''' </summary>
+    Private Sub NieuweKaart()
+        shrValue = objCards.DealCard()
+        picCard.Image = objCards.CardFace
+        lblCardsUsed.Text = Val(lblCardsUsed.Text) + 1
+
+        Call SetStatus(lblSlot1, picHand1)
+        Call SetStatus(lblSlot2, picHand2)
+        Call SetStatus(lblSlot3, picHand3)
+        Call SetStatus(lblSlot4, PicHand4)
+        Call SetStatus(lblSlot5, PicHand5)
+
+        ' The round is over when no hand can take the card; each hand at 21 earns a credit.
+        Dim blnOver As Boolean = Not (picHand1.Enabled Or picHand2.Enabled Or picHand3.Enabled Or _
+                                      PicHand4.Enabled Or PicHand5.Enabled)
+        If blnOver Then
+            For Each lblSlot As Label In New Label() {lblSlot1, lblSlot2, lblSlot3, lblSlot4, lblSlot5}
+                If Val(lblSlot.Text) = 21 Then lblCredits.Text = Val(lblCredits.Text) + 1
+            Next
+            ' With no credits left the game is over and its total goes into Top Scores.
+            If Val(lblCredits.Text) = 0 Then Call AddTopScore()
+        End If
+        PicStart.Enabled = blnOver
+        picUseCredit.Enabled = blnOver And Val(lblCredits.Text) > 0
+    End Sub
+
+    ''' <summary>
+    ''' Puts the Total Score among the others and shows the five best, highest first.
+    ''' </summary>
+    Private Sub AddTopScore()
+        Dim lblTopScores() As Label = {lblTopScore1, lblTopScore2, lblTopScore3, lblTopScore4, lblTopScore5}
+        Call objTopScores.Add(Val(lblTotalScore.Text))
+        Call objTopScores.Sort()
+        Call objTopScores.Reverse()
+        For intRank As Integer = 1 To Math.Min(5, objTopScores.Count)
+            lblTopScores(intRank - 1).Text = intRank & ". " & objTopScores(intRank - 1)
+        Next
     End Sub
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
