@@ -82,24 +82,19 @@ Public Class cfrmMain
             For Each lblSlot As Label In New Label() {lblSlot1, lblSlot2, lblSlot3, lblSlot4, lblSlot5}
                 If Val(lblSlot.Text) = 21 Then lblCredits.Text = Val(lblCredits.Text) + 1
             Next
-            ' With no credits left the game is over and its total goes into Top Scores.
-            If Val(lblCredits.Text) = 0 Then Call AddTopScore()
+            ' With no credits left the game is over and its total goes into Top Scores, best first.
+            If Val(lblCredits.Text) = 0 Then
+                Dim lblTopScores() As Label = {lblTopScore1, lblTopScore2, lblTopScore3, lblTopScore4, lblTopScore5}
+                Call objTopScores.Add(Val(lblTotalScore.Text))
+                Call objTopScores.Sort()
+                Call objTopScores.Reverse()
+                For intRank As Integer = 1 To Math.Min(5, objTopScores.Count)
+                    lblTopScores(intRank - 1).Text = intRank & ". " & objTopScores(intRank - 1)
+                Next
+            End If
         End If
         PicStart.Enabled = blnOver
         picUseCredit.Enabled = blnOver And Val(lblCredits.Text) > 0
-    End Sub
-
-    ''' <summary>
-    ''' Puts the Total Score among the others and shows the five best, highest first.
-    ''' </summary>
-    Private Sub AddTopScore()
-        Dim lblTopScores() As Label = {lblTopScore1, lblTopScore2, lblTopScore3, lblTopScore4, lblTopScore5}
-        Call objTopScores.Add(Val(lblTotalScore.Text))
-        Call objTopScores.Sort()
-        Call objTopScores.Reverse()
-        For intRank As Integer = 1 To Math.Min(5, objTopScores.Count)
-            lblTopScores(intRank - 1).Text = intRank & ". " & objTopScores(intRank - 1)
-        Next
     End Sub
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Plays a shown cfrmMain as a player would, by raising the Click events of its pictures.
 ''' </summary>
