@@ -29,12 +29,13 @@ Public Class cfrmMainTests
     ''' </summary>
     Private Property shrValue As Short
         Get
-            Return GetType(cfrmMain).GetField("shrValue", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frmMain)
+            Return objValueField.GetValue(frmMain)
         End Get
         Set(ByVal value As Short)
-            Call GetType(cfrmMain).GetField("shrValue", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(frmMain, value)
+            Call objValueField.SetValue(frmMain, value)
         End Set
     End Property
+    Private Shared ReadOnly objValueField As FieldInfo = GetType(cfrmMain).GetField("shrValue", BindingFlags.NonPublic Or BindingFlags.Instance)
 
     ''' <summary>
     ''' Puts each card on the first hand that can take it without making 21, else on the first that
