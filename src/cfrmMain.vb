@@ -162,10 +162,10 @@ Public Class cfrmMain
 
     Private Sub picStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicStart.Click
         If (CType(lblCredits.Text, Double)) <> 0 Then
-            Dim strMsg As MsgBoxResult = MsgBox("You still have credits left " & vbNewLine & _
+            Dim objAnswer As MsgBoxResult = MsgBox("You still have credits left " & vbNewLine & _
                   "Are you sure you want to start a new game", MsgBoxStyle.YesNo, "Credits Left")
 
-            If strMsg = MsgBoxResult.Yes Then
+            If objAnswer = MsgBoxResult.Yes Then
                 Call NewGame()
             Else
                 ' Declining the new game plays on with a further credit instead.
