@@ -127,36 +127,36 @@ Public Class cfrmMain
                                     picHand3.Click, _
                                     PicHand4.Click, _
                                     PicHand5.Click
-        Dim shrDifferentValue As Short
+        Dim shrAddedValue As Short
         ' The names are lower-cased because the slot pictures mix "picHand" and "PicHand".
         Select Case LCase(CType(sender, PictureBox).Name)
             Case "pichand1"
                 ' A card value of 0 tops the slot up to exactly 21, so with 14 in the slot it adds
                 ' 7.
-                shrDifferentValue = IIf(shrValue = 0, 21 - Val(lblSlot1.Text), shrValue)
-                lblSlot1.Text = Val(lblSlot1.Text) + shrDifferentValue
+                shrAddedValue = IIf(shrValue = 0, 21 - Val(lblSlot1.Text), shrValue)
+                lblSlot1.Text = Val(lblSlot1.Text) + shrAddedValue
                 picHand1.Tag = Val(picHand1.Tag) + 1
             Case "pichand2"
-                shrDifferentValue = IIf(shrValue = 0, 21 - Val(lblSlot2.Text), shrValue)
-                lblSlot2.Text = Val(lblSlot2.Text) + shrDifferentValue
+                shrAddedValue = IIf(shrValue = 0, 21 - Val(lblSlot2.Text), shrValue)
+                lblSlot2.Text = Val(lblSlot2.Text) + shrAddedValue
                 picHand2.Tag = Val(picHand2.Tag) + 1
             Case "pichand3"
-                shrDifferentValue = IIf(shrValue = 0, 21 - Val(lblSlot3.Text), shrValue)
-                lblSlot3.Text = Val(lblSlot3.Text) + shrDifferentValue
+                shrAddedValue = IIf(shrValue = 0, 21 - Val(lblSlot3.Text), shrValue)
+                lblSlot3.Text = Val(lblSlot3.Text) + shrAddedValue
                 picHand3.Tag = Val(picHand3.Tag) + 1
             Case "pichand4"
-                shrDifferentValue = IIf(shrValue = 0, 21 - Val(lblSlot4.Text), shrValue)
-                lblSlot4.Text = Val(lblSlot4.Text) + shrDifferentValue
+                shrAddedValue = IIf(shrValue = 0, 21 - Val(lblSlot4.Text), shrValue)
+                lblSlot4.Text = Val(lblSlot4.Text) + shrAddedValue
                 PicHand4.Tag = Val(PicHand4.Tag) + 1
             Case "pichand5"
-                shrDifferentValue = IIf(shrValue = 0, 21 - Val(lblSlot5.Text), shrValue)
-                lblSlot5.Text = Val(lblSlot5.Text) + shrDifferentValue
+                shrAddedValue = IIf(shrValue = 0, 21 - Val(lblSlot5.Text), shrValue)
+                lblSlot5.Text = Val(lblSlot5.Text) + shrAddedValue
                 PicHand5.Tag = Val(PicHand5.Tag) + 1
         End Select
 
         ' The same amount goes to both scores; only NewGame resets the total.
-        lblCurrentScore.Text = Val(lblCurrentScore.Text) + shrDifferentValue
-        lblTotalScore.Text = Val(lblTotalScore.Text) + shrDifferentValue
+        lblCurrentScore.Text = Val(lblCurrentScore.Text) + shrAddedValue
+        lblTotalScore.Text = Val(lblTotalScore.Text) + shrAddedValue
         Call NieuweKaart()
     End Sub
 
