@@ -161,7 +161,7 @@ Public Class cfrmMain
     End Sub
 
     Private Sub picStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicStart.Click
-        If (CType(lblCredits.Text, Double)) <> 0 Then
+        If CType(lblCredits.Text, Double) <> 0 Then
             Dim objAnswer As MsgBoxResult = MsgBox("You still have credits left " & vbNewLine & _
                   "Are you sure you want to start a new game", MsgBoxStyle.YesNo, "Credits Left")
 
@@ -191,7 +191,7 @@ Public Class cfrmMain
 
     Private Sub Credit()
 
-        lblUsedCredits.Text = (CType(lblUsedCredits.Text, Double)) + 1
+        lblUsedCredits.Text = CType(lblUsedCredits.Text, Double) + 1
         Call NieuwSpel()
     End Sub
 
